@@ -38,7 +38,8 @@ Namespace TSSFL
         Private Sub Open(ByVal pwd As String)
             Disconnect()
             Dim csb As New SqliteConnectionStringBuilder()
-            csb.DataSource = DbFile
+            ' The native SQLite library gets the path as it is, so "\" becomes this system's separator.
+            csb.DataSource = DbFile.Replace("\"c, IO.Path.DirectorySeparatorChar)
             csb.FailIfMissing = True
             If pwd.Length > 0 Then csb.Password = pwd
             _conn = New SqliteConnection(csb.ToString())
