@@ -28,7 +28,7 @@ Public Class BreaksTests
         f.Show()
         f.cbPrompt.Text = "Drink water"
         f.nudDuration.Value = 300
-        Ui.Answers.Enqueue("No")
+        Ui.Reply("No")
         f.bAdd.PerformClick()
         Check(f.nudDuration.Value = 120 AndAlso Ui.Shown.Last().Contains(SelfService.Nosa("pcwb_trial")), "the trial keeps breaks to 120 seconds")
         f.cbPrompt.Text = " "

@@ -37,13 +37,13 @@ Public Class MainTests
         Dim m As Main = My.MyProject.Forms.Main
         m.Show()
         Dim backup As String = IO.Path.Combine(IO.Path.GetTempPath(), "pcwb-backup-" & Process.GetCurrentProcess().Id & ".db")
-        For Each a As String In {"Yes", backup, "OK"} : Ui.Answers.Enqueue(a) : Next
+        Ui.Reply("Yes", backup, "OK")
         m.bTools.PerformClick()
         Pick(m.tsmiBR)
         Check(IO.File.Exists(backup) AndAlso Ui.Shown.Contains(SelfService.Nosa("back_succ")), "the backup is made")
         Dim before As String = Declarer.ss.Retrieve1V("SELECT breaks FROM breaks")
         Declarer.ss.Modify("UPDATE breaks SET breaks = 'Drink||30|10'")
-        For Each a As String In {"No", backup, "Yes", "OK"} : Ui.Answers.Enqueue(a) : Next
+        Ui.Reply("No", backup, "Yes", "OK")
         m.bTools.PerformClick()
         Pick(m.tsmiBR)
         Check(Ui.Shown.Contains(SelfService.Nosa("restored_ok")), "the restore is reported")
@@ -57,7 +57,7 @@ Public Class MainTests
         m.Show()
         Dim other As String = IO.Path.Combine(IO.Path.GetTempPath(), "pcwb-other-" & Process.GetCurrentProcess().Id & ".db")
         IO.File.WriteAllText(other, "not a data file")
-        For Each a As String In {"No", other, "Yes", "OK"} : Ui.Answers.Enqueue(a) : Next
+        Ui.Reply("No", other, "Yes", "OK")
         m.bTools.PerformClick()
         Pick(m.tsmiBR)
         Check(Ui.Shown.Contains(SelfService.Nosa("invalid_data")), "the file is refused")
@@ -71,7 +71,7 @@ Public Class MainTests
     Public Shared Sub RefusedKeyKeepsTheTrial()
         Dim m As Main = My.MyProject.Forms.Main
         m.Show()
-        For Each a As String In {"ABCD-EFGH-1234", "OK"} : Ui.Answers.Enqueue(a) : Next
+        Ui.Reply("ABCD-EFGH-1234", "OK")
         m.bLicense.PerformClick()
         Pick(m.tsmiLInput)
         Check(Ui.Shown.Contains(SelfService.Nosa("error_key")), "the key is refused")

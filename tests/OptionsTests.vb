@@ -16,7 +16,7 @@ Public Class OptionsTests
         With My.Settings
             Check(.start_pos = "T" AndAlso .delay = 5 AndAlso .no_break_periods = "09:00-10:00" AndAlso .no_break_days = "6" AndAlso Not .use_sound, "the settings are saved")
         End With
-        Ui.Answers.Enqueue("Yes")
+        Ui.Reply("Yes")
         f.bRestore.PerformClick()
         Check(f.rbNormal.Checked AndAlso f.nudDelay.Value = 2 AndAlso f.lbNoBreak.Items.Count = 3 AndAlso My.Settings.start_pos = "N", "the first settings are back")
     End Sub

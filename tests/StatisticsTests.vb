@@ -12,7 +12,7 @@ Public Class StatisticsTests
         Check(row(1).Text = SelfService.Nosa("excellent") AndAlso row(2).Text = SelfService.Nosa("poor"), "each break is graded")
         Check(f.lScore.Text = "72" AndAlso f.lGrade.Text = SelfService.Nosa("average_rate") AndAlso f.lTimes.Text = "2", f.lScore.Text)
         row(2).Selected = True
-        Ui.Answers.Enqueue("Yes")
+        Ui.Reply("Yes")
         f.bDel.PerformClick()
         Check(Declarer.ss.Retrieve1V("SELECT GROUP_CONCAT(sn) FROM log") = "1,3" AndAlso f.tlv.Items.Count = 1, "the row is deleted")
     End Sub

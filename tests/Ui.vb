@@ -9,6 +9,13 @@ Module Ui
         _timer.Start()
     End Sub
 
+    ''' <summary>Queues the answers for the next windows, in order.</summary>
+    Sub Reply(ParamArray replies() As String)
+        For Each r As String In replies
+            Answers.Enqueue(r)
+        Next
+    End Sub
+
     Private Sub Answer(sender As Object, e As EventArgs) Handles _timer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
