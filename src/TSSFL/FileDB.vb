@@ -70,7 +70,7 @@ Namespace TSSFL
         ''' <summary>The first value of the first row as text, or "" when there is no row.</summary>
         Public Function Retrieve1V(ByVal sql As String) As String
             SyncLock _lock
-                Using cmd As New SqliteCommand(sql, _conn)
+                Using cmd As SqliteCommand = Command(sql, New Object() {})
                     Dim v As Object = cmd.ExecuteScalar()
                     If v Is Nothing OrElse IsDBNull(v) Then Return String.Empty
                     Return v.ToString()
