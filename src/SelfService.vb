@@ -3,13 +3,13 @@
 ' order page and the licence line.
 Public Module SelfService
 
-    ''' <summary>The text of key in the loaded language, matched without regard to case; "" when absent.</summary>
+    ''' <summary>The text of key in the loaded language, matched without regard to case; the key itself when the language has no entry for it, such as a prompt the user typed.</summary>
     Public Function Nosa(ByVal key As String) As String
         If xeL Is Nothing OrElse key Is Nothing Then Return String.Empty
         For Each node As Xml.XmlNode In xeL.ChildNodes
             If String.Equals(node.Name, key, StringComparison.OrdinalIgnoreCase) Then Return node.InnerText
         Next
-        Return String.Empty
+        Return key
     End Function
 
     ''' <summary>Opens a web page, a file or a folder with the program the system gives it.</summary>

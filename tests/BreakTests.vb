@@ -18,12 +18,13 @@ Public Class BreakTests
         Check(CInt(Declarer.ss.Retrieve1V("SELECT actualduration FROM log")) < 30 AndAlso Application.OpenForms("TransparentBg") Is Nothing, "its length is logged")
     End Sub
 
-    ' Delaying moves the break by the delay setting and leaves no log.
+    ' A typed prompt is shown as it is; delaying moves the break by the delay setting and leaves no log.
     Public Shared Sub DelayMovesTheBreak()
         Declarer.ss.Modify("INSERT INTO todaybreaks(starttime, prompt, pic, duration) VALUES('23:59', 'Drink', '', 30)")
         Declarer.currentBreak = "Drink||30|23:59"
         My.MyProject.Forms.TransparentBg.Show()
         My.MyProject.Forms.Break.Show(My.MyProject.Forms.TransparentBg)
+        Check(My.MyProject.Forms.Break.lPrompt.Text = "Drink", My.MyProject.Forms.Break.lPrompt.Text)
         My.MyProject.Forms.Break.bDelay.PerformClick()
         Check(Declarer.ss.Retrieve1V("SELECT starttime FROM todaybreaks") = "00:01", "23:59 plus two minutes")
         Check(Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM log") = "0" AndAlso Not Declarer.executing, "no log is kept")
