@@ -129,7 +129,8 @@ Public Class Breaks
             nudDuration.Select()
             Exit Sub
         End If
-        Dim ptext As String = cbPrompt.Text.Trim
+        ' A pasted "|" passes cbPrompt_KeyPress, so it is taken out here too.
+        Dim ptext As String = cbPrompt.Text.Replace("|", "").Trim
         If ptext.Length < 1 Then
             MsgBox(Nosa("need_prompt"), MsgBoxStyle.Information)
             cbPrompt.Select()

@@ -189,12 +189,12 @@ Public Class Main
 #End Region
 
     ''' <summary>
-    ''' Fires every 20 seconds, per t's Interval. It tests only whether nextBreak is empty, not
-    ''' onOff, and splits the value the same way LoadLangText does.
+    ''' Fires every 20 seconds, per t's Interval. Like LoadLangText, it shows "none" when nextBreak
+    ''' is empty or reminders are off, and splits the value the same way.
     ''' </summary>
     Private Sub t_Tick(sender As System.Object, e As System.EventArgs) Handles t.Tick
         If Not startPath Like "*Debug" Then On Error Resume Next
-        If nextBreak.Length < 1 Then
+        If nextBreak.Length < 1 OrElse Not onOff Then
             bIndicator.Text = Nosa("next_break") + ": " + Nosa("none")
         Else
             bIndicator.Text = Nosa("next_break") + ": " + Microsoft.VisualBasic.Left(nextBreak, 6) + Nosa(nextBreak.Substring(6))

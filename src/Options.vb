@@ -184,7 +184,7 @@ Public Class Options
         End Select
     End Sub
 
-    Private Sub clbDays_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles clbDays.SelectedIndexChanged
+    Private Sub clbDays_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles clbDays.SelectedIndexChanged, clbDays.MouseUp, clbDays.KeyUp
         If Not Declarer.startPath Like "*Debug" Then On Error Resume Next
         ' At most six days can be checked. Checking the seventh undoes it, so breaks stay
         ' announced on at least one day.
@@ -238,7 +238,9 @@ Public Class Options
             Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run", "PC WorkBreak", Declarer.startPath & "\PC WorkBreak.exe", Microsoft.Win32.RegistryValueKind.String)
         Else
             ' With False, DeleteValue does not throw when the value is already absent.
-            Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True).DeleteValue("PC WorkBreak", False)
+            Dim runKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
+            runKey.DeleteValue("PC WorkBreak", False)
+            runKey.Close()
         End If
 
         ' LoadSettings treats any value other than "N" as the tray.

@@ -17,11 +17,11 @@ Public Class Splash
 
     Private Sub Me_SizeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         On Error Resume Next
-        Me.Size = Me.pbSplash.Size
+        Me.ClientSize = Me.pbSplash.Size
     End Sub
 
     Sub New()
-        On Error Resume Next
+        On Error GoTo Failed
         InitializeComponent()
 
         startPath = Application.StartupPath
@@ -60,7 +60,14 @@ Public Class Splash
             End If
 
             .DbPwd = "<DB_PASSWORD>"
-            .Connect()
+            If Not .Connect() Then Err.Raise(5, , .DbFile)
         End With
+        Exit Sub
+Failed:
+        ' A missing language file, a failed copy or a data file that does not open is reported,
+        ' and the program ends, as it does without the database.
+        MsgBox(String.Concat(Err.Description, vbNewLine, Nosa("stop_execution")), _
+               MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxSetForeground)
+        End
     End Sub
 End Class

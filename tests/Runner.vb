@@ -14,6 +14,18 @@ Module Runner
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(DbPath))
         AppPath = AppDomain.CurrentDomain.BaseDirectory.TrimEnd(IO.Path.DirectorySeparatorChar)
         Ui.Start()
+        ' The run of its own that StartTests starts: a start without its language file, which
+        ' ends the program.
+        If Environment.GetCommandLineArgs().Contains("--no-language") Then
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
+                                                                Console.Write(String.Join(vbNewLine, Ui.Shown))
+                                                                IO.Directory.Delete(home, True)
+                                                            End Sub
+            Reset()
+            My.Settings.lang = "xx"
+            Dim s As New Splash()
+            Return 1
+        End If
         Dim failed As Integer = 0, passed As Integer = 0
         For Each t As Type In GetType(Runner).Assembly.GetTypes().Where(Function(x) x.Name.EndsWith("Tests")).OrderBy(Function(x) x.Name)
             For Each m As Reflection.MethodInfo In t.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)

@@ -20,5 +20,13 @@ Public Class StartTests
         Dim closed As Boolean = False
         Try : Declarer.ss.Retrieve1V("SELECT 1") : Catch : closed = True : End Try
         Check(closed, "the data file is closed")
+        ' Without its language file the start reports the error and ends the program, so this runs
+        ' in a process of its own.
+        Dim info As New ProcessStartInfo(Process.GetCurrentProcess().MainModule.FileName, """" & GetType(Runner).Assembly.Location & """ --no-language") With {.UseShellExecute = False, .RedirectStandardOutput = True}
+        Using child As Process = Process.Start(info)
+            Dim said As String = child.StandardOutput.ReadToEnd()
+            child.WaitForExit()
+            Check(child.ExitCode = 0 AndAlso said.Contains("xx.xml") AndAlso said.Contains(SelfService.Nosa("stop_execution")), "the start without its language file says: " & said)
+        End Using
     End Sub
 End Class

@@ -10,9 +10,12 @@ Namespace My
             If Not Declarer.startPath Like "*Debug" Then
                 On Error Resume Next
             End If
-            Declarer.ss.Disconnect()
             Declarer.searcherThread.Abort()
             Declarer.executerThread.Abort()
+            ' The workers are stopped before the data file closes, so no query of theirs is cut.
+            Declarer.searcherThread.Join()
+            Declarer.executerThread.Join()
+            Declarer.ss.Disconnect()
             For Each proc As Process In Process.GetProcesses()
                 ' Only the first matching process is killed.
                 If proc.ProcessName.ToLower() = "pcwbwrapper" Then
