@@ -20,8 +20,10 @@ Public Module Executer
                         End If
                     End If
                 End If
-            Catch ex As Exception When Not startPath Like "*Debug"
-                ' As in the forms, an error stops the program only under a Debug start path.
+            Catch ex As Exception
+                ' As in the forms, an error stops the program only under a Debug start path. A
+                ' When filter would keep the thread running on Mono after an Abort inside the Try.
+                If startPath Like "*Debug" Then Throw
             End Try
             Threading.Thread.Sleep(1000)
         Loop

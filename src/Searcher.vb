@@ -16,8 +16,10 @@ Public Module Searcher
                 Else
                     nextBreak = String.Empty
                 End If
-            Catch ex As Exception When Not startPath Like "*Debug"
-                ' As in the forms, an error stops the program only under a Debug start path.
+            Catch ex As Exception
+                ' As in the forms, an error stops the program only under a Debug start path. A
+                ' When filter would keep the thread running on Mono after an Abort inside the Try.
+                If startPath Like "*Debug" Then Throw
                 writingQueue = False
             End Try
             Threading.Thread.Sleep(1000)

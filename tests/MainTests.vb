@@ -15,8 +15,8 @@ Public Class MainTests
         Next
         Declarer.executerThread = New Threading.Thread(AddressOf Executer.Start)
         Declarer.executerThread.Start()
-        WaitFor(Function() Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM queue") = "0", "the due break to be dropped")
-        Check(Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM todaybreaks") = "0" AndAlso Application.OpenForms("Break") Is Nothing, "no break is shown")
+        WaitFor(Function() Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM todaybreaks") = "0", "the due break to be dropped")
+        Check(Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM queue") = "0" AndAlso Application.OpenForms("Break") Is Nothing, "no break is shown")
         m.cmsTray.Show(m, Point.Empty)
         Pick(m.tsmiOnOff)
         Check(Declarer.onOff AndAlso m.tsmiOnOff.Text = SelfService.Nosa("turn_off1"), "the tray item turns reminders on")
