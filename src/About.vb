@@ -27,13 +27,13 @@ Public Class About
     Private Sub LoadLangText()
         If Not startPath Like "*Debug" Then On Error Resume Next
         ' The caption is prefixed, not replaced, so calling this twice repeats the prefix.
-        Me.Text = Nosa("about") & Me.Text
-        Me.lMember.Text = Nosa("ph_solution")
-        Me.lVer.Text = Nosa("version") & "9.1 (" & Nosa("build") & "034)"
-        Me.lCopyright.Text = Nosa("copyright") & "2011-2020 ZaldaNor Software. " & Nosa("rights")
+        Me.Text = Translate("about") & Me.Text
+        Me.lMember.Text = Translate("ph_solution")
+        Me.lVer.Text = Translate("version") & "9.1 (" & Translate("build") & "034)"
+        Me.lCopyright.Text = Translate("copyright") & "2011-2020 ZaldaNor Software. " & Translate("rights")
 
-        tt.SetToolTip(Me.pbCompLogo, Nosa("comp_home"))
-        tt.SetToolTip(Me.pbProdLogo, Nosa("prod_home"))
+        tt.SetToolTip(Me.pbCompLogo, Translate("comp_home"))
+        tt.SetToolTip(Me.pbProdLogo, Translate("prod_home"))
         ' The logo auto-sizes to its image, so it is right-aligned 3 px from the panel edge, e.g.
         ' 610 - 132 - 3 = 475.
         Me.pbCompLogo.Left = Me.p.Width - Me.pbCompLogo.Width - 3
@@ -82,7 +82,7 @@ Public Class About
         If Not startPath Like "*Debug" Then On Error Resume Next
         ' An empty licence type means trial.
         If licenseType.Length > 0 Then
-            lLicensed.Text = Nosa("licensed_to")
+            lLicensed.Text = Translate("licensed_to")
             ' Single-user types prefer the user name; team types below prefer the company. Other
             ' types leave the label unchanged.
             If InStrings(licenseType, "SG", "PS", "HM") Then
@@ -100,8 +100,8 @@ Public Class About
             Me.lCUName.ForeColor = Color.FromArgb(0, 174, 29)
             Me.lLicenseType.ForeColor = Color.FromArgb(0, 174, 29)
         Else
-            Me.lLicensed.Text = Nosa("trial_version")
-            Me.lCUName.Text = Nosa("pcwb_trial")
+            Me.lLicensed.Text = Translate("trial_version")
+            Me.lCUName.Text = Translate("pcwb_trial")
             Me.lCUName.ForeColor = Color.FromArgb(243, 82, 37)
             Me.lLicenseType.ForeColor = Color.FromArgb(243, 82, 37)
         End If

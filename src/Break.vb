@@ -18,9 +18,9 @@ Partial Public Class Break
 
     Private Sub LoadLangText()
         If Not startPath Like "*Debug" Then On Error Resume Next
-        l.Text = SelfService.Nosa("time_remaining")
-        b.Text = SelfService.Nosa("stop")
-        bDelay.Text = SelfService.Nosa("delay")
+        l.Text = SelfService.Translate("time_remaining")
+        b.Text = SelfService.Translate("stop")
+        bDelay.Text = SelfService.Translate("delay")
 
         ' Keeps the countdown 9 px right of the translated label, whose width follows its new
         ' text.
@@ -108,7 +108,7 @@ Partial Public Class Break
         s = My.Settings.start_sound.ToLower.Replace(".\sounds\", startPath & "\sounds\")
         If FileIO.FileSystem.FileExists(s) Then My.Computer.Audio.Play(s)
 
-        lPrompt.Text = SelfService.Nosa(_currBreak(0))
+        lPrompt.Text = SelfService.Translate(_currBreak(0))
         s = _currBreak(1).Replace(".\pics\", startPath & "\pics\")
         If FileIO.FileSystem.FileExists(s) Then
             TImage.FitlyDisplayImage(pb, s)

@@ -11,7 +11,7 @@ Public Class Breaks
             On Error Resume Next
         End If
         ' Duration is held in seconds and shown in minutes to one decimal, e.g. 90 gives "= 1.5".
-        lMinutes.Text = "= " & Math.Round(nudDuration.Value / 60, 1).ToString & " " & Nosa("minutes")
+        lMinutes.Text = "= " & Math.Round(nudDuration.Value / 60, 1).ToString & " " & Translate("minutes")
     End Sub
 
     Private Sub cbPrompt_KeyPress(ByVal sender As Object, _
@@ -56,7 +56,7 @@ Public Class Breaks
         Dim ofd As New OpenFileDialog
         Dim dir As String = startPath.ToLower & "\pics"
 
-        ofd.Filter = Nosa("image") & "|*.gif;*.jpg;*.jpeg;*.bmp;*.wmf;*.png;*.ico"
+        ofd.Filter = Translate("image") & "|*.gif;*.jpg;*.jpeg;*.bmp;*.wmf;*.png;*.ico"
         ofd.Multiselect = False
         ofd.InitialDirectory = dir
         ofd.ShowDialog()
@@ -68,7 +68,7 @@ Public Class Breaks
                 ' straight from the pics folder suggest a prompt text, and only when a translation
                 ' exists for that file name.
                 If fi.DirectoryName.ToLower = dir Then
-                    Dim p As String = Nosa("bp_" & fi.Name.ToLower)
+                    Dim p As String = Translate("bp_" & fi.Name.ToLower)
                     If p.Length > 0 Then cbPrompt.Text = p
                 End If
             End If
@@ -87,7 +87,7 @@ Public Class Breaks
                 If FileIO.FileSystem.FileExists(pb.ImageLocation) Then
                     TFile.ExecFileFolder(pb.ImageLocation)
                 Else
-                    MsgBox(Nosa("dia_not_exists"), MsgBoxStyle.Information)
+                    MsgBox(Translate("dia_not_exists"), MsgBoxStyle.Information)
                     pb.ImageLocation = ""
                 End If
             End If
@@ -117,10 +117,10 @@ Public Class Breaks
         ' With no license type, a duration over 120 seconds is refused. The value is cut back to
         ' 120 whatever the answer to the purchase question.
         If (licenseType.Length < 1) AndAlso (nudDuration.Value > 120) Then
-            If MsgBox(Nosa("dear_user") & vbNewLine & vbNewLine & _
-                      Nosa("pcwb_trial") & vbNewLine & vbNewLine & _
-                      Nosa("no_limit") & vbNewLine & vbNewLine & _
-                      Nosa("ask_purchase"), _
+            If MsgBox(Translate("dear_user") & vbNewLine & vbNewLine & _
+                      Translate("pcwb_trial") & vbNewLine & vbNewLine & _
+                      Translate("no_limit") & vbNewLine & vbNewLine & _
+                      Translate("ask_purchase"), _
                       MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel) = _
                       MsgBoxResult.Yes Then
                 Purchase()
@@ -132,7 +132,7 @@ Public Class Breaks
         ' A pasted "|" passes cbPrompt_KeyPress, so it is taken out here too.
         Dim ptext As String = cbPrompt.Text.Replace("|", "").Trim
         If ptext.Length < 1 Then
-            MsgBox(Nosa("need_prompt"), MsgBoxStyle.Information)
+            MsgBox(Translate("need_prompt"), MsgBoxStyle.Information)
             cbPrompt.Select()
             Exit Sub
         End If
@@ -144,7 +144,7 @@ Public Class Breaks
                     ' zero-padded "HH:mm", and both range ends are inclusive. Each period in
                     ' no_break_periods is "start-end", and periods are joined by "|".
                     If (dtpTime.Text >= Split(p, "-")(0)) AndAlso (dtpTime.Text <= Split(p, "-")(1)) Then
-                        MsgBox(Nosa("no_break_times_limit"), _
+                        MsgBox(Translate("no_break_times_limit"), _
                                MsgBoxStyle.Information)
                         dtpTime.Select()
                         Exit Sub
@@ -155,7 +155,7 @@ Public Class Breaks
         For Each li As ListViewItem In tlv.Items
             ' Prompt texts must be unique, compared case-insensitively.
             If li.Text.Trim.ToLower = ptext.ToLower Then
-                MsgBox(Nosa("break_exists"), MsgBoxStyle.Information)
+                MsgBox(Translate("break_exists"), MsgBoxStyle.Information)
                 cbPrompt.Select()
                 Exit Sub
             End If
@@ -178,11 +178,11 @@ Public Class Breaks
             On Error Resume Next
         End If
         If tlv.Items.Count < 1 Then
-            MsgBox(Nosa("no_break"), MsgBoxStyle.Information)
+            MsgBox(Translate("no_break"), MsgBoxStyle.Information)
             cbPrompt.Select()
             Exit Sub
         End If
-        WaitPrompt(Nosa("saving"), Me, lProgress)
+        WaitPrompt(Translate("saving"), Me, lProgress)
         Dim sqlst As String = String.Empty
         Dim prompt As String = String.Empty
         For Each li As ListViewItem In tlv.Items
@@ -209,7 +209,7 @@ Public Class Breaks
                   sqlst.Replace("'", "''") & "'")
         AddTodayBreaks()
         AfterPrompt(Me, lProgress)
-        MsgBox(Nosa("save_succ"), MsgBoxStyle.Information)
+        MsgBox(Translate("save_succ"), MsgBoxStyle.Information)
     End Sub
 
     Sub New()
@@ -231,28 +231,28 @@ Public Class Breaks
         If Not startPath Like "*Debug" Then
             On Error Resume Next
         End If
-        Me.Text = Nosa(Me.Text)
+        Me.Text = Translate(Me.Text)
         For Each col As ColumnHeader In tlv.Columns
-            col.Text = Nosa(col.Text)
+            col.Text = Translate(col.Text)
         Next
         For Each c As Control In Me.Controls
-            c.Text = Nosa(c.Text)
+            c.Text = Translate(c.Text)
             If TypeOf (c) Is GroupBox Then
                 For Each gboxc As Control In c.Controls
-                    gboxc.Text = Nosa(gboxc.Text)
+                    gboxc.Text = Translate(gboxc.Text)
                 Next
             End If
         Next
         ' The radio buttons sit in Panel1 inside the group box, one level deeper than the loop
         ' above reaches, so they are translated here.
-        rbTime.Text = Nosa(rbTime.Text)
-        rbFrequency.Text = Nosa(rbFrequency.Text)
-        tt.SetToolTip(bSel, Nosa("sel_diagram"))
-        tt.SetToolTip(bRemove, Nosa("remove_diagram"))
-        tt.SetToolTip(bFull, Nosa("view_full"))
-        tt.SetToolTip(bDel, Nosa("remove_sel_rows"))
-        tt.SetToolTip(bDiagram, Nosa("view_dia"))
-        tt.SetToolTip(bPredefined, Nosa("load_pre_breaks"))
+        rbTime.Text = Translate(rbTime.Text)
+        rbFrequency.Text = Translate(rbFrequency.Text)
+        tt.SetToolTip(bSel, Translate("sel_diagram"))
+        tt.SetToolTip(bRemove, Translate("remove_diagram"))
+        tt.SetToolTip(bFull, Translate("view_full"))
+        tt.SetToolTip(bDel, Translate("remove_sel_rows"))
+        tt.SetToolTip(bDiagram, Translate("view_dia"))
+        tt.SetToolTip(bPredefined, Translate("load_pre_breaks"))
         ' Both labels are right-aligned to the wider translated label plus a 9 pixel margin, and
         ' the controls after them follow on from that edge.
         Dim maxlw As Integer = lPrompt.Width
@@ -283,10 +283,10 @@ Public Class Breaks
             On Error Resume Next
         End If
         cbPrompt.Items.Clear()
-        cbPrompt.Items.Add(Nosa("bp_break.jpg"))
-        cbPrompt.Items.Add(Nosa("bp_stretch.gif"))
-        cbPrompt.Items.Add(Nosa("bp_walk.gif"))
-        cbPrompt.Items.Add(Nosa("bp_eye-exercises.gif"))
+        cbPrompt.Items.Add(Translate("bp_break.jpg"))
+        cbPrompt.Items.Add(Translate("bp_stretch.gif"))
+        cbPrompt.Items.Add(Translate("bp_walk.gif"))
+        cbPrompt.Items.Add(Translate("bp_eye-exercises.gif"))
     End Sub
 
     Private Sub LoadBreaks()
@@ -310,7 +310,7 @@ Public Class Breaks
         For Each ent As String In ents
             Dim parts() As String = Split(ent, "|")
             Dim li As ListViewItem = tlv.Items.Add( _
-                            IIf(parts(0) Like "BP_*", Nosa(parts(0)), parts(0)).ToString)
+                            IIf(parts(0) Like "BP_*", Translate(parts(0)), parts(0)).ToString)
             li.Tag = parts(1)
             li.SubItems.Add(Math.Round(CInt(parts(2)) / 60, 1).ToString)
             li.SubItems(1).Tag = parts(2)
@@ -318,11 +318,11 @@ Public Class Breaks
             ' which has at most 3. For example, "10:30" is shown as a time and "36" as every 36
             ' minutes.
             If parts(3).Length > 3 Then
-                li.SubItems.Add(Nosa("fixed_time") & ": " & parts(3))
+                li.SubItems.Add(Translate("fixed_time") & ": " & parts(3))
             Else
-                li.SubItems.Add(Nosa("fixed_frequency") & ": " & _
-                                Nosa("per") & " " & parts(3) & " " & _
-                                Nosa("minutes"))
+                li.SubItems.Add(Translate("fixed_frequency") & ": " & _
+                                Translate("per") & " " & parts(3) & " " & _
+                                Translate("minutes"))
             End If
             li.SubItems(2).Tag = parts(3)
         Next
@@ -357,12 +357,12 @@ Public Class Breaks
         End If
         If tlv.Items.Count > 0 Then
             If tlv.SelectedItems.Count < 1 Then
-                MsgBox(Nosa("sel_break_first"), MsgBoxStyle.Information)
+                MsgBox(Translate("sel_break_first"), MsgBoxStyle.Information)
                 Exit Sub
             End If
             Dim diafn As String = tlv.SelectedItems(0).Tag.ToString.Trim
             If diafn.Length < 1 Then
-                MsgBox(Nosa("no_diagram"), MsgBoxStyle.Information)
+                MsgBox(Translate("no_diagram"), MsgBoxStyle.Information)
                 Exit Sub
             End If
             ' Relative paths were stored by bAdd with a leading ".\" and are resolved against the
@@ -373,7 +373,7 @@ Public Class Breaks
             If FileIO.FileSystem.FileExists(diafn) Then
                 TFile.ExecFileFolder(diafn)
             Else
-                MsgBox(diafn & vbNewLine & Nosa("dia_not_exists"), MsgBoxStyle.Information)
+                MsgBox(diafn & vbNewLine & Translate("dia_not_exists"), MsgBoxStyle.Information)
             End If
         End If
     End Sub
@@ -395,7 +395,7 @@ Public Class Breaks
         End If
         If tlv.Items.Count > 0 Then
             If tlv.SelectedItems.Count < 1 Then
-                MsgBox(Nosa("sel_break_first"), MsgBoxStyle.Information)
+                MsgBox(Translate("sel_break_first"), MsgBoxStyle.Information)
                 Exit Sub
             End If
             For Each li As ListViewItem In tlv.SelectedItems
@@ -410,7 +410,7 @@ Public Class Breaks
         If Not startPath Like "*Debug" Then
             On Error Resume Next
         End If
-        If MsgBox(Nosa("load_pre_break"), _
+        If MsgBox(Translate("load_pre_break"), _
                   MsgBoxStyle.Question Or MsgBoxStyle.YesNoCancel) = _
                   MsgBoxResult.Yes Then
             ' This replaces the current list without saving. Nothing is stored until Save is

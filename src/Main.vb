@@ -21,60 +21,60 @@ Public Class Main
         Dim tsmi As ToolStripMenuItem
         Dim found As Boolean
         ' Only direct children of the form are visited, and only those whose AccessibleDescription
-        ' holds a non-empty key get Nosa's result as Text, so bIndicator and the image buttons
+        ' holds a non-empty key get Translate's result as Text, so bIndicator and the image buttons
         ' keep their own text.
         For Each ctl As Control In Me.Controls
             If ctl.AccessibleDescription IsNot Nothing Then
                 If ctl.AccessibleDescription.Length > 0 Then
-                    ctl.Text = Nosa(ctl.AccessibleDescription)
+                    ctl.Text = Translate(ctl.AccessibleDescription)
                 End If
             End If
         Next
         ' The image buttons keep their tooltip key in Tag; an AccessibleDescription on them would
         ' make the loop above overwrite their Text.
-        tt.SetToolTip(bMinimize, Nosa(bMinimize.Tag.ToString()))
-        tt.SetToolTip(bClose, Nosa(bClose.Tag.ToString()))
+        tt.SetToolTip(bMinimize, Translate(bMinimize.Tag.ToString()))
+        tt.SetToolTip(bClose, Translate(bClose.Tag.ToString()))
         ' The tooltip comes from onOff rather than Tag, so it names the action the switch would
         ' take next: turn_off while on, turn_on while off.
-        tt.SetToolTip(bSwitch, Nosa(IIf(onOff, "turn_off", "turn_on").ToString()))
-        tt.SetToolTip(bLang, Nosa(bLang.Tag.ToString()))
-        tt.SetToolTip(bHelp, Nosa(bHelp.Tag.ToString()))
-        tt.SetToolTip(bLicense, Nosa(bLicense.Tag.ToString()))
-        tt.SetToolTip(bTools, Nosa(bTools.Tag.ToString()))
+        tt.SetToolTip(bSwitch, Translate(IIf(onOff, "turn_off", "turn_on").ToString()))
+        tt.SetToolTip(bLang, Translate(bLang.Tag.ToString()))
+        tt.SetToolTip(bHelp, Translate(bHelp.Tag.ToString()))
+        tt.SetToolTip(bLicense, Translate(bLicense.Tag.ToString()))
+        tt.SetToolTip(bTools, Translate(bTools.Tag.ToString()))
         ' cmsLicense, cmsTools and cmsTray hold only menu items, which is why these loops can type
         ' the loop variable as ToolStripMenuItem; a separator in any of them would break that
         ' cast.
         For Each item As ToolStripMenuItem In cmsLicense.Items
             If item.AccessibleDescription IsNot Nothing Then
                 If item.AccessibleDescription.Length > 0 Then
-                    item.Text = Nosa(item.AccessibleDescription)
+                    item.Text = Translate(item.AccessibleDescription)
                 End If
             End If
         Next
         For Each item As ToolStripMenuItem In cmsTools.Items
             If item.AccessibleDescription IsNot Nothing Then
                 If item.AccessibleDescription.Length > 0 Then
-                    item.Text = Nosa(item.AccessibleDescription)
+                    item.Text = Translate(item.AccessibleDescription)
                 End If
             End If
         Next
         For Each item As ToolStripMenuItem In cmsTray.Items
             If item.AccessibleDescription IsNot Nothing Then
                 If item.AccessibleDescription.Length > 0 Then
-                    item.Text = Nosa(item.AccessibleDescription)
+                    item.Text = Translate(item.AccessibleDescription)
                 End If
             End If
         Next
         ' tsmiOnOff has no AccessibleDescription, so the tray loop skips it and its caption is
         ' chosen here from onOff.
-        tsmiOnOff.Text = Nosa(IIf(onOff, "turn_off1", "turn_on1").ToString())
+        tsmiOnOff.Text = Translate(IIf(onOff, "turn_off1", "turn_on1").ToString())
         ' cmsHelp mixes menu items with separators, so each entry is type-tested before the cast.
         For Each item As Object In cmsHelp.Items
             If TypeOf item Is ToolStripMenuItem Then
                 tsmi = CType(item, ToolStripMenuItem)
                 If tsmi.AccessibleDescription IsNot Nothing Then
                     If tsmi.AccessibleDescription.Length > 0 Then
-                        tsmi.Text = Nosa(tsmi.AccessibleDescription)
+                        tsmi.Text = Translate(tsmi.AccessibleDescription)
                     End If
                 End If
             End If
@@ -107,7 +107,7 @@ Public Class Main
             ' Adding the text "-" to a context menu's items creates a separator rather than a menu
             ' item.
             .Items.Add("-")
-            .Items.Add(Nosa("free_key"))
+            .Items.Add(Translate("free_key"))
         End With
         For Each item As Object In cmsLangs.Items
             If TypeOf item Is ToolStripMenuItem Then
@@ -155,13 +155,13 @@ Public Class Main
         End If
         ' Shows "none" when nextBreak is empty or reminders are off.
         If nextBreak.Length < 1 Then
-            bIndicator.Text = Nosa("next_break") + ": " + Nosa("none")
+            bIndicator.Text = Translate("next_break") + ": " + Translate("none")
         ElseIf onOff Then
-            ' The first six characters are shown as they are and the rest goes to Nosa as a key:
-            ' "123456abc" displays "123456" followed by Nosa's text for "abc".
-            bIndicator.Text = Nosa("next_break") + ": " + Microsoft.VisualBasic.Left(nextBreak, 6) + Nosa(nextBreak.Substring(6))
+            ' The first six characters are shown as they are and the rest goes to Translate as a
+            ' key: "123456abc" displays "123456" followed by Translate's text for "abc".
+            bIndicator.Text = Translate("next_break") + ": " + Microsoft.VisualBasic.Left(nextBreak, 6) + Translate(nextBreak.Substring(6))
         Else
-            bIndicator.Text = Nosa("next_break") + ": " + Nosa("none")
+            bIndicator.Text = Translate("next_break") + ": " + Translate("none")
         End If
     End Sub
 
@@ -174,7 +174,7 @@ Public Class Main
     Private Sub Me_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         If Not startPath Like "*Debug" Then On Error Resume Next
         If e.CloseReason = CloseReason.UserClosing Then
-            If MsgBox(Nosa("exit_prompt"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) <> MsgBoxResult.Yes Then
+            If MsgBox(Translate("exit_prompt"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) <> MsgBoxResult.Yes Then
                 e.Cancel = True
             End If
         End If
@@ -195,9 +195,9 @@ Public Class Main
     Private Sub t_Tick(sender As System.Object, e As System.EventArgs) Handles t.Tick
         If Not startPath Like "*Debug" Then On Error Resume Next
         If nextBreak.Length < 1 OrElse Not onOff Then
-            bIndicator.Text = Nosa("next_break") + ": " + Nosa("none")
+            bIndicator.Text = Translate("next_break") + ": " + Translate("none")
         Else
-            bIndicator.Text = Nosa("next_break") + ": " + Microsoft.VisualBasic.Left(nextBreak, 6) + Nosa(nextBreak.Substring(6))
+            bIndicator.Text = Translate("next_break") + ": " + Microsoft.VisualBasic.Left(nextBreak, 6) + Translate(nextBreak.Substring(6))
         End If
     End Sub
 
@@ -388,7 +388,7 @@ Public Class Main
             Case "tsmiHLatest"
                 ' CheckLatestVer runs between WaitPrompt and AfterPrompt, which both get this form
                 ' and lProgress, so AfterPrompt waits until the check returns.
-                WaitPrompt(Nosa("check_update"), Me, lProgress)
+                WaitPrompt(Translate("check_update"), Me, lProgress)
                 CheckLatestVer(False)
                 AfterPrompt(Me, lProgress)
             Case "tsmiHFB"
@@ -407,13 +407,13 @@ Public Class Main
         ' Turning on leaves the indicator alone, and t's next tick refreshes it within 20 seconds.
         If onOff Then
             bSwitch.Image = My.Resources.off
-            tt.SetToolTip(bSwitch, Nosa("turn_on"))
-            tsmiOnOff.Text = Nosa("turn_on1")
-            bIndicator.Text = Nosa("next_break") + ": " + Nosa("none")
+            tt.SetToolTip(bSwitch, Translate("turn_on"))
+            tsmiOnOff.Text = Translate("turn_on1")
+            bIndicator.Text = Translate("next_break") + ": " + Translate("none")
         Else
             bSwitch.Image = My.Resources._on
-            tt.SetToolTip(bSwitch, Nosa("turn_off"))
-            tsmiOnOff.Text = Nosa("turn_off1")
+            tt.SetToolTip(bSwitch, Translate("turn_off"))
+            tsmiOnOff.Text = Translate("turn_off1")
         End If
         onOff = Not onOff
     End Sub
@@ -436,11 +436,11 @@ Public Class Main
                 ' Asks repeatedly until a key verifies; only ERR_KEY loops back for another try,
                 ' and any other error leaves the method.
                 Do
-                    key = InputBox(Nosa("input_key_prompt")).Trim()
+                    key = InputBox(Translate("input_key_prompt")).Trim()
                     ' A blank entry ends the method without a message; InputBox also returns an
                     ' empty string on Cancel.
                     If key.Length < 1 Then Exit Sub
-                    WaitPrompt(Nosa("verifying"), Me, lProgress)
+                    WaitPrompt(Translate("verifying"), Me, lProgress)
                     ' An empty return means success; DisplayLicense runs after every attempt,
                     ' whether it worked or not.
                     msg = VerifyLicense(key, "PCWB", licCompany, licUser, licenseType, licensedPCs, licExpire)
@@ -448,17 +448,17 @@ Public Class Main
                     DisplayLicense(Me)
                     If msg.Length > 0 Then
                         If msg = "ERR_KEY" Then
-                            MsgBox(Nosa("error_key"), MsgBoxStyle.Exclamation)
+                            MsgBox(Translate("error_key"), MsgBoxStyle.Exclamation)
                         ElseIf msg = "ERR_CONN" Then
-                            MsgBox(Nosa("internet_err"), MsgBoxStyle.Exclamation)
+                            MsgBox(Translate("internet_err"), MsgBoxStyle.Exclamation)
                             Exit Sub
                         ElseIf msg = "ERR_TIME" Then
                             ' Yes clicks tsmiLBuy in code, so the purchase path runs as if the
                             ' user had picked it.
-                            If MsgBox(Nosa("lic_expi") & vbNewLine & vbNewLine & Nosa("renew_lic"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) = MsgBoxResult.Yes Then tsmiLBuy.PerformClick()
+                            If MsgBox(Translate("lic_expi") & vbNewLine & vbNewLine & Translate("renew_lic"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) = MsgBoxResult.Yes Then tsmiLBuy.PerformClick()
                             Exit Sub
                         ElseIf msg = "ERR_PCS" Then
-                            If MsgBox(Nosa("used_up_pcs"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) = MsgBoxResult.Yes Then tsmiLBuy.PerformClick()
+                            If MsgBox(Translate("used_up_pcs"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) = MsgBoxResult.Yes Then tsmiLBuy.PerformClick()
                             Exit Sub
                         Else
                             Exit Sub
@@ -474,7 +474,7 @@ Public Class Main
                         Exit Do
                     End If
                 Loop
-                MsgBox(Nosa("congratulation"), MsgBoxStyle.Information)
+                MsgBox(Translate("congratulation"), MsgBoxStyle.Information)
             Case "tsmiLRetrieve"
                 Select Case My.Settings.lang
                     Case "de"
@@ -548,7 +548,7 @@ Public Class Main
                 My.Settings.lang = "ko"
             Case "Español"
                 My.Settings.lang = "es"
-            Case Nosa("free_key")
+            Case Translate("free_key")
                 OpenRes(My.Settings.u_translate)
         End Select
         My.Settings.Save()
@@ -596,27 +596,27 @@ Public Class Main
         Select Case e.ClickedItem.Name
             Case "tsmiBR"
                 ' Yes backs up, No restores and Cancel does nothing.
-                Select Case MsgBox(Nosa("back_restore_ask"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information)
+                Select Case MsgBox(Translate("back_restore_ask"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Information)
                     Case MsgBoxResult.Yes
                         Dim pd As New SaveFileDialog
-                        pd.Filter = Nosa("pcwb_filter")
+                        pd.Filter = Translate("pcwb_filter")
                         ' Suggests a name ending in the current date as eight yyyyMMdd digits; the
                         ' file is copied without calling ss.Disconnect.
                         pd.FileName = "PCWBBackup_" + Format(Now(), "yyyyMMdd")
                         Select Case pd.ShowDialog
                             Case DialogResult.OK, DialogResult.Yes
                                 FileCopy(ss.DbFile, pd.FileName)
-                                MsgBox(Nosa("back_succ"), MsgBoxStyle.Information)
+                                MsgBox(Translate("back_succ"), MsgBoxStyle.Information)
                         End Select
                     Case MsgBoxResult.No
                         Dim pd As New OpenFileDialog
-                        pd.Filter = Nosa("pcwb_filter")
+                        pd.Filter = Translate("pcwb_filter")
                         pd.Multiselect = False
                         ' The dialog result is ignored; a cancelled dialog leaves FileName empty,
                         ' which ends the restore.
                         pd.ShowDialog()
                         If pd.FileName.Length < 1 Then Exit Sub
-                        If Not MsgBox(Nosa("override"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) = MsgBoxResult.Yes Then Exit Sub
+                        If Not MsgBox(Translate("override"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) = MsgBoxResult.Yes Then Exit Sub
                         ' Order matters: ss is disconnected before its file is overwritten, and a
                         ' .old copy is made first. If ss.Connect rejects the restored file, the
                         ' copy is put back and ss is reconnected. The .old file is deleted either
@@ -625,11 +625,11 @@ Public Class Main
                         FileCopy(ss.DbFile, ss.DbFile & ".old")
                         FileCopy(pd.FileName, ss.DbFile)
                         If ss.Connect() Then
-                            MsgBox(Nosa("restored_ok"), MsgBoxStyle.Information)
+                            MsgBox(Translate("restored_ok"), MsgBoxStyle.Information)
                         Else
                             FileCopy(ss.DbFile & ".old", ss.DbFile)
                             ss.Connect()
-                            MsgBox(Nosa("invalid_data"), MsgBoxStyle.Exclamation)
+                            MsgBox(Translate("invalid_data"), MsgBoxStyle.Exclamation)
                         End If
                         Kill(ss.DbFile & ".old")
                 End Select

@@ -9,16 +9,16 @@ Public Class Options
         ' instead of raising.
         If Not Declarer.startPath Like "*Debug" Then On Error Resume Next
 
-        Me.Text = Nosa(AccessibleName)
+        Me.Text = Translate(AccessibleName)
         For Each c As Control In Controls
             ' Only top-level controls and the direct children of group boxes are translated. A
             ' control with an empty AccessibleName keeps its designer text.
-            If c.AccessibleName IsNot Nothing AndAlso c.AccessibleName.Length > 0 Then c.Text = Nosa(c.AccessibleName)
+            If c.AccessibleName IsNot Nothing AndAlso c.AccessibleName.Length > 0 Then c.Text = Translate(c.AccessibleName)
             If TypeOf (c) Is GroupBox Then
                 For Each cont As Control In c.Controls
-                    If cont.AccessibleName IsNot Nothing AndAlso cont.AccessibleName.Length > 0 Then cont.Text = Nosa(cont.AccessibleName)
+                    If cont.AccessibleName IsNot Nothing AndAlso cont.AccessibleName.Length > 0 Then cont.Text = Translate(cont.AccessibleName)
                     If TypeOf (cont) Is Button Then
-                        If cont.AccessibleDescription IsNot Nothing AndAlso cont.AccessibleDescription.Length > 0 Then tt.SetToolTip(cont, Nosa(cont.AccessibleDescription))
+                        If cont.AccessibleDescription IsNot Nothing AndAlso cont.AccessibleDescription.Length > 0 Then tt.SetToolTip(cont, Translate(cont.AccessibleDescription))
                     End If
 
                 Next
@@ -46,7 +46,7 @@ Public Class Options
         Dim fOFD As New OpenFileDialog
         Dim selFile As String = String.Empty
 
-        fOFD.Filter = Nosa("audio") & "|*.wav"
+        fOFD.Filter = Translate("audio") & "|*.wav"
         fOFD.Multiselect = False
         fOFD.InitialDirectory = System.Environment.GetEnvironmentVariable("WinDir") & "\media"
 
@@ -69,29 +69,29 @@ Public Class Options
         If Not Declarer.startPath Like "*Debug" Then On Error Resume Next
         Select Case CType(sender, Control).Name
             Case "bDelStart"
-                tbStart.Text = Nosa("sel_audio")
+                tbStart.Text = Translate("sel_audio")
             Case "bDelEnd"
-                tbEnd.Text = Nosa("sel_audio")
+                tbEnd.Text = Translate("sel_audio")
         End Select
     End Sub
     Private Sub PlaySound_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bPlayStart.Click, bPlayEnd.Click
         If Not Declarer.startPath Like "*Debug" Then On Error Resume Next
         Select Case CType(sender, Control).Name
             Case "bPlayStart"
-                If tbStart.Text = Nosa("sel_audio") Then
-                    MsgBox(Nosa("sel_audio"), MsgBoxStyle.Information) : Exit Sub
+                If tbStart.Text = Translate("sel_audio") Then
+                    MsgBox(Translate("sel_audio"), MsgBoxStyle.Information) : Exit Sub
                 ElseIf Not FileIO.FileSystem.FileExists(tbStart.Text) Then
-                    tbStart.Text = Nosa("sel_audio")
-                    MsgBox(Nosa("sound_not_exist"), MsgBoxStyle.Information) : Exit Sub
+                    tbStart.Text = Translate("sel_audio")
+                    MsgBox(Translate("sound_not_exist"), MsgBoxStyle.Information) : Exit Sub
 
                 Else : My.Computer.Audio.Play(tbStart.Text)
                 End If
             Case "bPlayEnd"
-                If tbEnd.Text = Nosa("sel_audio") Then
-                    MsgBox(Nosa("sel_audio"), MsgBoxStyle.Information) : Exit Sub
+                If tbEnd.Text = Translate("sel_audio") Then
+                    MsgBox(Translate("sel_audio"), MsgBoxStyle.Information) : Exit Sub
                 ElseIf Not FileIO.FileSystem.FileExists(tbEnd.Text) Then
-                    tbEnd.Text = Nosa("sel_audio")
-                    MsgBox(Nosa("sound_not_exist"), MsgBoxStyle.Information) : Exit Sub
+                    tbEnd.Text = Translate("sel_audio")
+                    MsgBox(Translate("sound_not_exist"), MsgBoxStyle.Information) : Exit Sub
                 Else : My.Computer.Audio.Play(tbEnd.Text)
                 End If
         End Select
@@ -132,9 +132,9 @@ Public Class Options
         ' This is the reverse of the relative form written on save. A missing file shows the
         ' sel_audio placeholder, which means no sound.
         tbStart.Text = My.Settings.start_sound.Replace(".\sounds\", startPath & "\sounds\")
-        If Not FileIO.FileSystem.FileExists(tbStart.Text) Then tbStart.Text = Nosa("sel_audio")
+        If Not FileIO.FileSystem.FileExists(tbStart.Text) Then tbStart.Text = Translate("sel_audio")
         tbEnd.Text = My.Settings.end_sound.Replace(".\sounds\", startPath & "\sounds\")
-        If Not FileIO.FileSystem.FileExists(tbEnd.Text) Then tbEnd.Text = Nosa("sel_audio")
+        If Not FileIO.FileSystem.FileExists(tbEnd.Text) Then tbEnd.Text = Translate("sel_audio")
     End Sub
 
     Private Sub Periods_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bAddPeriod.Click, bDelPeriod.Click, bClsPeriods.Click, bPredefinedPeriods.Click
@@ -143,7 +143,7 @@ Public Class Options
         Select Case CType(sender, Control).Name
             Case "bAddPeriod"
                 If dtpS.Text = "00:00" AndAlso dtpE.Text = "23:59" Then
-                    MsgBox(Nosa("whole_day"), MsgBoxStyle.Information)
+                    MsgBox(Translate("whole_day"), MsgBoxStyle.Information)
                     dtpS.Select()
                     Exit Sub
                 End If
@@ -154,7 +154,7 @@ Public Class Options
                 ' This rejects periods shorter than 30 minutes. An end before the start gives a
                 ' negative difference, so a period cannot run past midnight.
                 If DateDiff(DateInterval.Minute, selStart, selEnd) < 30 Then
-                    MsgBox(Nosa("period_small"), MsgBoxStyle.Information)
+                    MsgBox(Translate("period_small"), MsgBoxStyle.Information)
                     dtpS.Select()
                     Exit Sub
                 End If
@@ -166,7 +166,7 @@ Public Class Options
                     OrElse (Split(str.ToString, "-")(0) >= dtpS.Text AndAlso Split(str.ToString, "-")(0) <= dtpE.Text) _
                     OrElse (Split(str.ToString, "-")(1) >= dtpS.Text AndAlso Split(str.ToString, "-")(1) <= dtpE.Text) _
                     Then
-                        MsgBox(Nosa("period_cross"), MsgBoxStyle.Information)
+                        MsgBox(Translate("period_cross"), MsgBoxStyle.Information)
                         dtpS.Select()
                         Exit Sub
                     End If
@@ -190,7 +190,7 @@ Public Class Options
         ' announced on at least one day.
         If clbDays.GetItemChecked(clbDays.SelectedIndex) Then
             If clbDays.CheckedItems.Count > 6 Then
-                MsgBox(Nosa("all_days"), MsgBoxStyle.Information)
+                MsgBox(Translate("all_days"), MsgBoxStyle.Information)
                 clbDays.SetItemChecked(clbDays.SelectedIndex, False)
             End If
         End If
@@ -215,18 +215,18 @@ Public Class Options
         If Not Declarer.startPath Like "*Debug" Then On Error Resume Next
         If cbUseSound.Checked Then
             ' Saving is blocked only when both sounds are unset. One sound alone is allowed.
-            If tbStart.Text = tbEnd.Text AndAlso tbStart.Text = Nosa("sel_audio") Then
-                MsgBox(Nosa("sel_audio"), MsgBoxStyle.Information) : Exit Sub
+            If tbStart.Text = tbEnd.Text AndAlso tbStart.Text = Translate("sel_audio") Then
+                MsgBox(Translate("sel_audio"), MsgBoxStyle.Information) : Exit Sub
             End If
             ' The file may have been deleted since it was chosen.
-            If tbStart.Text <> Nosa("sel_audio") AndAlso Not FileIO.FileSystem.FileExists(tbStart.Text) Then
-                MsgBox(tbStart.Text & vbCrLf & Nosa("sound_not_exist"), MsgBoxStyle.Information)
-                tbStart.Text = Nosa("sel_audio")
+            If tbStart.Text <> Translate("sel_audio") AndAlso Not FileIO.FileSystem.FileExists(tbStart.Text) Then
+                MsgBox(tbStart.Text & vbCrLf & Translate("sound_not_exist"), MsgBoxStyle.Information)
+                tbStart.Text = Translate("sel_audio")
                 Exit Sub
             End If
-            If tbEnd.Text <> Nosa("sel_audio") AndAlso Not FileIO.FileSystem.FileExists(tbEnd.Text) Then
-                MsgBox(tbEnd.Text & vbCrLf & Nosa("sound_not_exist"), MsgBoxStyle.Information)
-                tbEnd.Text = Nosa("sel_audio")
+            If tbEnd.Text <> Translate("sel_audio") AndAlso Not FileIO.FileSystem.FileExists(tbEnd.Text) Then
+                MsgBox(tbEnd.Text & vbCrLf & Translate("sound_not_exist"), MsgBoxStyle.Information)
+                tbEnd.Text = Translate("sel_audio")
                 Exit Sub
             End If
         End If
@@ -271,11 +271,11 @@ Public Class Options
         ' The placeholder text becomes an empty string. Paths under startPath\sounds are stored
         ' relative, after lowercasing. For example, "C:\App\sounds\start.wav" becomes
         ' ".\sounds\start.wav".
-        My.Settings.start_sound = tbStart.Text.Replace(Nosa("sel_audio"), "").ToLower.Replace(Declarer.startPath.ToLower & "\sounds\", ".\sounds\")
-        My.Settings.end_sound = tbEnd.Text.Replace(Nosa("sel_audio"), "").ToLower.Replace(Declarer.startPath.ToLower & "\sounds\", ".\sounds\")
+        My.Settings.start_sound = tbStart.Text.Replace(Translate("sel_audio"), "").ToLower.Replace(Declarer.startPath.ToLower & "\sounds\", ".\sounds\")
+        My.Settings.end_sound = tbEnd.Text.Replace(Translate("sel_audio"), "").ToLower.Replace(Declarer.startPath.ToLower & "\sounds\", ".\sounds\")
 
         My.Settings.Save()
-        MsgBox(Nosa("save_succ"), MsgBoxStyle.Information)
+        MsgBox(Translate("save_succ"), MsgBoxStyle.Information)
     End Sub
 
     Private Sub bPredefinedSounds_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bPredefinedSounds.Click
@@ -287,7 +287,7 @@ Public Class Options
     Private Sub bRestore_Click(ByVal sender As Object, ByVal e As EventArgs) Handles bRestore.Click
         If Not Declarer.startPath Like "*Debug" Then On Error Resume Next
         ' No and Cancel both leave the settings untouched.
-        If MsgBox(Nosa("restore_set"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Exit Sub
+        If MsgBox(Translate("restore_set"), MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Exit Sub
         InitSettings()
         ' The controls are refilled from My.Settings after InitSettings.
         LoadSettings()

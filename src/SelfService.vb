@@ -4,7 +4,7 @@
 Public Module SelfService
 
     ''' <summary>The text of key in the loaded language, matched without regard to case; the key itself when the language has no entry for it, such as a prompt the user typed.</summary>
-    Public Function Nosa(ByVal key As String) As String
+    Public Function Translate(ByVal key As String) As String
         If xeL Is Nothing OrElse key Is Nothing Then Return String.Empty
         For Each node As Xml.XmlNode In xeL.ChildNodes
             If String.Equals(node.Name, key, StringComparison.OrdinalIgnoreCase) Then Return node.InnerText
@@ -89,15 +89,15 @@ Public Module SelfService
                 latest = New Version(wc.DownloadString(My.Settings.u_ver).Trim())
             End Using
         Catch ex As Exception
-            If Not silent Then MsgBox(Nosa("internet_err"), MsgBoxStyle.Exclamation)
+            If Not silent Then MsgBox(Translate("internet_err"), MsgBoxStyle.Exclamation)
             Exit Sub
         End Try
         If latest > Reflection.Assembly.GetExecutingAssembly().GetName().Version Then
-            If MsgBox(Nosa("new_version") & " " & latest.ToString, MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            If MsgBox(Translate("new_version") & " " & latest.ToString, MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                 OpenRes(My.Settings.u_installer)
             End If
         ElseIf Not silent Then
-            MsgBox(Nosa("latest_version"), MsgBoxStyle.Information)
+            MsgBox(Translate("latest_version"), MsgBoxStyle.Information)
         End If
     End Sub
 
@@ -133,8 +133,8 @@ Public Module SelfService
 
     ''' <summary>Writes the licence line of the main window or of About: the trial, or whom the licence is for.</summary>
     Public Sub DisplayLicense(ByVal frm As Form)
-        Dim text As String = Nosa("trial_version")
-        If licenseType.Length > 0 Then text = Nosa("licensed_to") & " " & IIf(licUser.Length > 0, licUser, licCompany).ToString
+        Dim text As String = Translate("trial_version")
+        If licenseType.Length > 0 Then text = Translate("licensed_to") & " " & IIf(licUser.Length > 0, licUser, licCompany).ToString
         If TypeOf frm Is Main Then
             CType(frm, Main).lLicense.Text = text
         ElseIf TypeOf frm Is About Then

@@ -53,8 +53,8 @@ Public Class Splash
 
             ' Without the database, report its path and end the program.
             If Not FileIO.FileSystem.FileExists(.DbFile) Then
-                MsgBox(String.Concat(Nosa("database_lost"), vbNewLine, .DbFile, _
-                       vbNewLine, Nosa("stop_execution")), _
+                MsgBox(String.Concat(Translate("database_lost"), vbNewLine, .DbFile, _
+                       vbNewLine, Translate("stop_execution")), _
                        MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxSetForeground)
                 End
             End If
@@ -66,7 +66,7 @@ Public Class Splash
 Failed:
         ' A missing language file, a failed copy or a data file that does not open is reported,
         ' and the program ends, as it does without the database.
-        MsgBox(String.Concat(Err.Description, vbNewLine, Nosa("stop_execution")), _
+        MsgBox(String.Concat(Err.Description, vbNewLine, Translate("stop_execution")), _
                MsgBoxStyle.Critical + MsgBoxStyle.MsgBoxSetForeground)
         End
     End Sub

@@ -29,16 +29,16 @@ Public Class Statistics
 
     Private Sub LoadLangText()
         If Not startPath Like "*Debug" Then On Error Resume Next
-        Me.Text = Nosa(Me.Text)
+        Me.Text = Translate(Me.Text)
         For Each ch As ColumnHeader In tlv.Columns
-            ch.Text = Nosa(ch.Tag.ToString)
+            ch.Text = Translate(ch.Tag.ToString)
         Next
 
         For Each ctl As Control In Me.Controls
-            ctl.Text = Nosa(ctl.Text)
+            ctl.Text = Translate(ctl.Text)
             If TypeOf (ctl) Is GroupBox Then
                 For Each subctl As Control In ctl.Controls
-                    subctl.Text = Nosa(subctl.Text)
+                    subctl.Text = Translate(subctl.Text)
                 Next
             End If
         Next
@@ -78,16 +78,16 @@ Public Class Statistics
             score = CInt(dr(5)) * 100 / CInt(dr(4))
             Select Case score
                 Case Is < 60
-                    lvi = tlv.Items.Add(Nosa("poor"))
+                    lvi = tlv.Items.Add(Translate("poor"))
                     lvi.ImageIndex = 3
                 Case 60 To 79
-                    lvi = tlv.Items.Add(Nosa("average_rate"))
+                    lvi = tlv.Items.Add(Translate("average_rate"))
                     lvi.ImageIndex = 2
                 Case 80 To 89
-                    lvi = tlv.Items.Add(Nosa("good"))
+                    lvi = tlv.Items.Add(Translate("good"))
                     lvi.ImageIndex = 1
                 Case Is >= 90
-                    lvi = tlv.Items.Add(Nosa("excellent"))
+                    lvi = tlv.Items.Add(Translate("excellent"))
                     lvi.ImageIndex = 0
             End Select
             ' bDel_Click builds its DELETE statement from this sn.
@@ -95,7 +95,7 @@ Public Class Statistics
             lvi.SubItems.Add(score.ToString)
             lvi.SubItems.Add(Format(CDate(dr(1)), "d") & " " & Format(CDate(dr(1)), "HH:mm:ss"))
             lvi.SubItems.Add(Format(CDate(dr(2)), "d") & " " & Format(CDate(dr(2)), "HH:mm:ss"))
-            lvi.SubItems.Add(Nosa(dr(3).ToString))
+            lvi.SubItems.Add(Translate(dr(3).ToString))
             ' The value is shown divided by 60 to one decimal, for example 1500 shows as 25. The
             ' raw value goes in Tag so the totals add unrounded numbers.
             lvi.SubItems.Add(Math.Round(CInt(dr(4)) / 60, 1).ToString)
@@ -108,7 +108,7 @@ Public Class Statistics
             ' Sort arrows are removed from every header before one is put back.
             ch.Text = ch.Text.Replace(" ▼", "").Replace(" ▲", "")
         Next
-        tlv.Columns(2).Text = Nosa(tlv.Columns(2).Tag.ToString) & " ▼"
+        tlv.Columns(2).Text = Translate(tlv.Columns(2).Tag.ToString) & " ▼"
         tlv.ListViewItemSorter = New ListViewItemComparer(2, SortOrder.Descending)
 
 
@@ -126,16 +126,16 @@ Public Class Statistics
 
             Select Case score
                 Case Is < 60
-                    lGrade.Text = Nosa("poor")
+                    lGrade.Text = Translate("poor")
                     pb.Image = My.Resources.poor.ToBitmap
                 Case 60 To 79
-                    lGrade.Text = Nosa("average_rate")
+                    lGrade.Text = Translate("average_rate")
                     pb.Image = My.Resources.average.ToBitmap
                 Case 80 To 89
-                    lGrade.Text = Nosa("good")
+                    lGrade.Text = Translate("good")
                     pb.Image = My.Resources.good.ToBitmap
                 Case Is >= 90
-                    lGrade.Text = Nosa("excellent")
+                    lGrade.Text = Translate("excellent")
                     pb.Image = My.Resources.excellent.ToBitmap
             End Select
 
@@ -204,11 +204,11 @@ Public Class Statistics
         If tlv.Items.Count < 1 Then Return
         If tlv.SelectedItems.Count > 0 Then
             ' Only Yes goes on; No and Cancel both abort.
-            If MsgBox(Nosa("del_rows_prompt"), MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then
+            If MsgBox(Translate("del_rows_prompt"), MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then
                 Exit Sub
             End If
         Else
-            MsgBox(Nosa("sel_row_first"), MsgBoxStyle.Information)
+            MsgBox(Translate("sel_row_first"), MsgBoxStyle.Information)
             Exit Sub
         End If
 

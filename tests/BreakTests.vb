@@ -10,7 +10,7 @@ Public Class BreakTests
         Declarer.executerThread.Start()
         WaitFor(Function() Application.OpenForms("Break") IsNot Nothing, "the break window")
         Dim b As Break = CType(Application.OpenForms("Break"), Break)
-        Check(b.lPrompt.Text = SelfService.Nosa("bp_walk.gif") AndAlso b.lCountdown.Text = "00:30", b.lPrompt.Text)
+        Check(b.lPrompt.Text = SelfService.Translate("bp_walk.gif") AndAlso b.lCountdown.Text = "00:30", b.lPrompt.Text)
         Check(Declarer.ss.Retrieve1V("SELECT shouldduration FROM log") = "30", "the break is logged")
         b.b.PerformClick()
         WaitFor(Function() Not Declarer.executing, "the break to end")

@@ -18,7 +18,7 @@ Public Class BreaksTests
         f.bSave.PerformClick()
         Dim saved As String = Declarer.ss.Retrieve1V("SELECT breaks FROM breaks")
         Check(saved.Contains("Drink water|") AndAlso saved.Contains("|60|30") AndAlso saved.Contains("BP_BREAK.JPG|"), saved)
-        Check(Not saved.Contains(gone) AndAlso Ui.Shown.Contains(SelfService.Nosa("save_succ")), saved)
+        Check(Not saved.Contains(gone) AndAlso Ui.Shown.Contains(SelfService.Translate("save_succ")), saved)
     End Sub
 
     ' Refused: a trial break over two minutes, an empty prompt, a prompt already listed in
@@ -30,22 +30,22 @@ Public Class BreaksTests
         f.nudDuration.Value = 300
         Ui.Reply("No")
         f.bAdd.PerformClick()
-        Check(f.nudDuration.Value = 120 AndAlso Ui.Shown.Last().Contains(SelfService.Nosa("pcwb_trial")), "the trial keeps breaks to 120 seconds")
+        Check(f.nudDuration.Value = 120 AndAlso Ui.Shown.Last().Contains(SelfService.Translate("pcwb_trial")), "the trial keeps breaks to 120 seconds")
         f.cbPrompt.Text = " "
         f.bAdd.PerformClick()
-        Check(Ui.Shown.Last() = SelfService.Nosa("need_prompt"), "a prompt is needed")
+        Check(Ui.Shown.Last() = SelfService.Translate("need_prompt"), "a prompt is needed")
         f.cbPrompt.Text = f.tlv.Items(0).Text.ToUpper()
         f.rbFrequency.Checked = True
         f.bAdd.PerformClick()
-        Check(Ui.Shown.Last() = SelfService.Nosa("break_exists"), "prompts are unique")
+        Check(Ui.Shown.Last() = SelfService.Translate("break_exists"), "prompts are unique")
         f.cbPrompt.Text = "Drink water"
         f.rbTime.Checked = True
         f.dtpTime.Value = Today.AddHours(12.5)
         f.bAdd.PerformClick()
-        Check(Ui.Shown.Last() = SelfService.Nosa("no_break_times_limit") AndAlso f.tlv.Items.Count = 4, "12:30 lies in a no-break period")
+        Check(Ui.Shown.Last() = SelfService.Translate("no_break_times_limit") AndAlso f.tlv.Items.Count = 4, "12:30 lies in a no-break period")
         f.tlv.Items.Clear()
         f.bSave.PerformClick()
-        Check(Ui.Shown.Last() = SelfService.Nosa("no_break") AndAlso Declarer.ss.Retrieve1V("SELECT breaks FROM breaks").Length > 0, "an empty list is not saved")
+        Check(Ui.Shown.Last() = SelfService.Translate("no_break") AndAlso Declarer.ss.Retrieve1V("SELECT breaks FROM breaks").Length > 0, "an empty list is not saved")
     End Sub
 
     ' Today's breaks: a frequency repeats until midnight, nothing falls in a no-break period and

@@ -6,10 +6,10 @@ Public Class MainTests
         m.Show()
         Declarer.nextBreak = "10:30 BP_WALK.GIF"
         m.LoadLangText()
-        Check(m.bIndicator.Text.EndsWith("10:30 " & SelfService.Nosa("bp_walk.gif")), m.bIndicator.Text)
+        Check(m.bIndicator.Text.EndsWith("10:30 " & SelfService.Translate("bp_walk.gif")), m.bIndicator.Text)
         m.bSwitch.PerformClick()
-        Check(Not Declarer.onOff AndAlso m.tsmiOnOff.Text = SelfService.Nosa("turn_on1"), "reminders are off")
-        Check(m.bIndicator.Text.EndsWith(SelfService.Nosa("none")), m.bIndicator.Text)
+        Check(Not Declarer.onOff AndAlso m.tsmiOnOff.Text = SelfService.Translate("turn_on1"), "reminders are off")
+        Check(m.bIndicator.Text.EndsWith(SelfService.Translate("none")), m.bIndicator.Text)
         For Each table As String In {"queue", "todaybreaks"}
             Declarer.ss.Modify("INSERT INTO " & table & "(starttime, prompt, pic, duration) VALUES('00:00', 'Drink', '', 30)")
         Next
@@ -19,7 +19,7 @@ Public Class MainTests
         Check(Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM queue") = "0" AndAlso Application.OpenForms("Break") Is Nothing, "no break is shown")
         m.cmsTray.Show(m, Point.Empty)
         Pick(m.tsmiOnOff)
-        Check(Declarer.onOff AndAlso m.tsmiOnOff.Text = SelfService.Nosa("turn_off1"), "the tray item turns reminders on")
+        Check(Declarer.onOff AndAlso m.tsmiOnOff.Text = SelfService.Translate("turn_off1"), "the tray item turns reminders on")
     End Sub
 
     ' Picking a language saves it, loads its file and checks it in the menu.
@@ -40,13 +40,13 @@ Public Class MainTests
         Ui.Reply("Yes", backup, "OK")
         m.bTools.PerformClick()
         Pick(m.tsmiBR)
-        Check(IO.File.Exists(backup) AndAlso Ui.Shown.Contains(SelfService.Nosa("back_succ")), "the backup is made")
+        Check(IO.File.Exists(backup) AndAlso Ui.Shown.Contains(SelfService.Translate("back_succ")), "the backup is made")
         Dim before As String = Declarer.ss.Retrieve1V("SELECT breaks FROM breaks")
         Declarer.ss.Modify("UPDATE breaks SET breaks = 'Drink||30|10'")
         Ui.Reply("No", backup, "Yes", "OK")
         m.bTools.PerformClick()
         Pick(m.tsmiBR)
-        Check(Ui.Shown.Contains(SelfService.Nosa("restored_ok")), "the restore is reported")
+        Check(Ui.Shown.Contains(SelfService.Translate("restored_ok")), "the restore is reported")
         Check(Declarer.ss.Retrieve1V("SELECT breaks FROM breaks") = before, "the backed-up breaks are back")
         IO.File.Delete(backup)
     End Sub
@@ -60,7 +60,7 @@ Public Class MainTests
         Ui.Reply("No", other, "Yes", "OK")
         m.bTools.PerformClick()
         Pick(m.tsmiBR)
-        Check(Ui.Shown.Contains(SelfService.Nosa("invalid_data")), "the file is refused")
+        Check(Ui.Shown.Contains(SelfService.Translate("invalid_data")), "the file is refused")
         Check(Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM breaks") = "1", "the data file in use is back")
         Check(Not IO.File.Exists(Declarer.ss.DbFile & ".old"), "the spare copy is removed")
         IO.File.Delete(other)
@@ -74,8 +74,8 @@ Public Class MainTests
         Ui.Reply("ABCD-EFGH-1234", "OK")
         m.bLicense.PerformClick()
         Pick(m.tsmiLInput)
-        Check(Ui.Shown.Contains(SelfService.Nosa("error_key")), "the key is refused")
+        Check(Ui.Shown.Contains(SelfService.Translate("error_key")), "the key is refused")
         Check(My.Settings.key = "" AndAlso Declarer.licenseType = "", "no licence is taken")
-        Check(m.lLicense.Text = SelfService.Nosa("trial_version"), m.lLicense.Text)
+        Check(m.lLicense.Text = SelfService.Translate("trial_version"), m.lLicense.Text)
     End Sub
 End Class

@@ -30,12 +30,12 @@ Public Class OptionsTests
             f.dtpS.Value = Date.Parse(p(0))
             f.dtpE.Value = Date.Parse(p(1))
             f.bAddPeriod.PerformClick()
-            Check(Ui.Shown.Last() = SelfService.Nosa(p(2)) AndAlso f.lbNoBreak.Items.Count = 3, p(2))
+            Check(Ui.Shown.Last() = SelfService.Translate(p(2)) AndAlso f.lbNoBreak.Items.Count = 3, p(2))
         Next
         f.bDelStart.PerformClick()
         f.bDelEnd.PerformClick()
         f.nudDelay.Value = 5
         f.bSave.PerformClick()
-        Check(Ui.Shown.Last() = SelfService.Nosa("sel_audio") AndAlso My.Settings.delay = 2, "nothing is saved without a sound")
+        Check(Ui.Shown.Last() = SelfService.Translate("sel_audio") AndAlso My.Settings.delay = 2, "nothing is saved without a sound")
     End Sub
 End Class

@@ -7,7 +7,7 @@ Public Class StartTests
         Declarer.ss.Disconnect()
         Dim s As New Splash()
         Check(My.Settings.lang = "en", "the language comes from lang.ini")
-        Check(SelfService.Nosa("next_break").Length > 0, "the language file is loaded")
+        Check(SelfService.Translate("next_break").Length > 0, "the language file is loaded")
         Check(Declarer.ss.Retrieve1V("SELECT COUNT(*) FROM breaks") = "1", "the data file is open")
         s.Dispose()
         Dim app As New My.MyApplication()
@@ -26,7 +26,7 @@ Public Class StartTests
         Using child As Process = Process.Start(info)
             Dim said As String = child.StandardOutput.ReadToEnd()
             child.WaitForExit()
-            Check(child.ExitCode = 0 AndAlso said.Contains("xx.xml") AndAlso said.Contains(SelfService.Nosa("stop_execution")), "the start without its language file says: " & said)
+            Check(child.ExitCode = 0 AndAlso said.Contains("xx.xml") AndAlso said.Contains(SelfService.Translate("stop_execution")), "the start without its language file says: " & said)
         End Using
     End Sub
 End Class

@@ -9,8 +9,8 @@ Public Class StatisticsTests
         f.Show()
         Check(f.tlv.Items.Count = 2, "only the last seven days")
         Dim row = Function(sn As Integer) f.tlv.Items.Cast(Of ListViewItem).Single(Function(i) CInt(i.Tag) = sn)
-        Check(row(1).Text = SelfService.Nosa("excellent") AndAlso row(2).Text = SelfService.Nosa("poor"), "each break is graded")
-        Check(f.lScore.Text = "72" AndAlso f.lGrade.Text = SelfService.Nosa("average_rate") AndAlso f.lTimes.Text = "2", f.lScore.Text)
+        Check(row(1).Text = SelfService.Translate("excellent") AndAlso row(2).Text = SelfService.Translate("poor"), "each break is graded")
+        Check(f.lScore.Text = "72" AndAlso f.lGrade.Text = SelfService.Translate("average_rate") AndAlso f.lTimes.Text = "2", f.lScore.Text)
         row(2).Selected = True
         Ui.Reply("Yes")
         f.bDel.PerformClick()

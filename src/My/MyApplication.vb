@@ -70,11 +70,11 @@ Namespace My
             If result.Length > 0 Then
                 Select Case result
                     Case "ERR_TIME"
-                        If MsgBox(SelfService.Nosa("lic_expi") & vbCrLf & vbCrLf & SelfService.Nosa("renew_lic"), MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question Or MsgBoxStyle.MsgBoxSetForeground) = MsgBoxResult.Yes Then
+                        If MsgBox(SelfService.Translate("lic_expi") & vbCrLf & vbCrLf & SelfService.Translate("renew_lic"), MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question Or MsgBoxStyle.MsgBoxSetForeground) = MsgBoxResult.Yes Then
                             My.Forms.Main.tsmiLBuy.PerformClick()
                         End If
                     Case "ERR_PCS"
-                        If MsgBox(SelfService.Nosa("used_up_pcs"), MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question Or MsgBoxStyle.MsgBoxSetForeground) = MsgBoxResult.Yes Then
+                        If MsgBox(SelfService.Translate("used_up_pcs"), MsgBoxStyle.YesNoCancel Or MsgBoxStyle.Question Or MsgBoxStyle.MsgBoxSetForeground) = MsgBoxResult.Yes Then
                             My.Forms.Main.tsmiLBuy.PerformClick()
                         End If
                 End Select
