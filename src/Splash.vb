@@ -1,4 +1,4 @@
-Imports TSSFL.Util
+Imports TSSFL.Utility
 
 Public Class Splash
 

@@ -1,6 +1,6 @@
 Imports TSSFL.FileDB
 Imports TSSFL.UIControl
-Imports TSSFL.SelfService
+Imports SelfService
 
 Public Class Statistics
 
